@@ -1,0 +1,9 @@
+Public NotInheritable Class StartScreen
+
+    ''' <summary>
+    ''' Timer1 starts enabled at creation with the default 100 ms interval.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
+        Me.Hide()
+    End Sub
+End Class
