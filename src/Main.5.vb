@@ -112,6 +112,18 @@ Partial Public Class Main
             End Try
         End If
     End Sub
+    ''' <summary>
+    ''' Clears the read-only flag of the file so that it can be replaced. False when that fails.
+    ''' </summary>
+    Private Function RemoveWriteProtection(ByVal datei As String) As Boolean
+        Try
+            Dim fi As New FileInfo(datei)
+            If fi.IsReadOnly Then fi.IsReadOnly = False
+            Return True
+        Catch
+            Return False
+        End Try
+    End Function
     Private Sub ButtonItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem37.Click
         MsgBox("Erfolgreich wiederhergestellt!")
         ' The local working copy is first reset from the local .bak. The game folder is then

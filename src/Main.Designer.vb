@@ -1155,6 +1155,7 @@ Partial Class Main
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.GroupBox5)
+        Me.Controls.Add(Me.Panel3)
         Me.Name = "Main"
         Me.RibbonControl1.ResumeLayout(False)
         Me.RibbonControl1.PerformLayout()

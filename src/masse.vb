@@ -1,0 +1,3 @@
+Public Class masse
+
+End Class
