@@ -169,6 +169,39 @@ Partial Public Class Main
         File.Copy(CurDir() + "\data\handling1.dat", CurDir() + "\data\handling.dat")
     End Sub
 
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        Initialise()
+        ' Each list holds the names its Click handler knows, in the order the handler tests them.
+        AutoCombo.Items.AddRange(New Object() { _
+            "ADMIRAL", "AIRTUG", "AMBULANCE", "BANSHEE", "BENSON", "BIFF", "BLISTA", "BOBCAT", "BOXVILLE", _
+            "BUCCANEER", "BURRITO", "BURRITO2", "BUS", "CABBY", "CAVCADE", "CHAVOS", "COGNOS", "COMET", _
+            "CONTENDER", "COQUETTE", "DF8", "DILETT", "DUKES", "EMPEROR", "EMPEROR2", "ESPERANT", "FACTION", _
+            "FBI", "FELTZER", "FEROCI", "FIRETRUK", "FLATBED", "FORTUNE", "FORKLIFT", "FUTO", "FXT", "HABANERO", _
+            "HAKUMAI", "HUNTLEY", "INFERNUS", "INGOT", "INTRUDER", "LANSTALK", "LOKUS", "MANANA", "MARBELLA", _
+            "MERIT", "MINIVAN", "MOONBEAM", "MRTASTY", "MULE", "NOOSE", "ORACLE", "PACKER", "PATRIOT", _
+            "PERENNIAL", "PEYOTE", "PHANTOM", "PINNACLE", "PMP600", "POLICE", "POLICE2", "POLPAT", "PONY", _
+            "PREMIER", "PRES", "PRIMO", "RANCHER", "REBLA", "RIPLEY", "ROMAN", "ROMERO", "RUINER", "SABRE", _
+            "SABRE2", "SABREGT", "SCHAFTER", "SENTINEL", "SOLAIR", "SPEEDO", "STALLION", "STEED", "STOCKADE", _
+            "STRATUM", "STRETCH", "SULTAN", "SULTANRS", "SUPERGT", "SWAT", "TAXI", "TAXI2", "TRASH", "TURISMO", _
+            "URANUS", "VIGERO", "VIGERO2", "VINCENT", "VIRGO", "VOODOO", "WASHINGTON", "WILLARD", "YANKEE"})
+        BooteCombo.Items.AddRange(New Object() {"DINGHY", "MARQUIS", "PREDATOR", "REEFER", "SQUALO", "TROPIC", "TUG", "JETMAX"})
+        FlugCombo.Items.AddRange(New Object() {"ANNHIL", "MAVERICK", "POLMAV", "TOURMAV", "ANDROM", "DODO", "FIGHTER"})
+        RadCombo.Items.AddRange(New Object() {"FAGGIO", "HELLFURY", "NRG900", "PCJ", "SANCHEZ", "ZOMBIE"})
+        SonstigesCombo.Items.AddRange(New Object() {"SUBWAY", "CABLECAR"})
+    End Sub
+
+    Private Sub ButtonItem15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem15.Click
+        viewer.Show()
+    End Sub
+
+    Private Sub ButtonItem17_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem17.Click
+        masse.Show()
+    End Sub
+
+    Private Sub ButtonItem13_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem13.Click
+        Me.Close()
+    End Sub
+
     Private Sub Main_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
         ' The online update check runs only when the setting is enabled. It runs after the form is
         ' shown, so the window appears before the check.

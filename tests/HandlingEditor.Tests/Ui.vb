@@ -37,6 +37,26 @@ Module Ui
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' Makes a new working folder whose data\handling.dat has a line for each vehicle of the form's
+    ''' list, field j of line i reading "i.j" (fieldCount fields after the name), and moves there.
+    ''' </summary>
+    Function UseDataFolder(ByVal form As Handling_Editor.Main, Optional ByVal fieldCount As Integer = 36) As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "data"))
+        Dim lines = form.ListBox1.Items.Cast(Of String)().Select(
+            Function(name, i) name & String.Concat(Enumerable.Range(1, fieldCount).Select(Function(j) "   " & i & "." & j)))
+        IO.File.WriteAllLines(IO.Path.Combine(folder, "data", "handling.dat"), lines)
+        Environment.CurrentDirectory = folder
+        Return folder
+    End Function
+
+    ''' <summary>Picks the vehicle in the named list of the ribbon, as a user does.</summary>
+    Sub Pick(ByVal form As Form, ByVal list As String, ByVal vehicle As String)
+        Find(form, list).Controls.OfType(Of ComboBox)().Single().SelectedItem = vehicle
+        Application.DoEvents()
+    End Sub
+
     Sub Show(ByVal form As Form)
         form.Show()
         Application.DoEvents()
