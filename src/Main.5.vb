@@ -133,7 +133,7 @@ Partial Public Class Main
         File.Delete(My.Settings.Verz + "\common\data\handling.dat")
         File.Copy(CurDir() + "\data\handling.dat", My.Settings.Verz + "\common\data\handling.dat")
     End Sub
-    Private Sub ButtonItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem6.Click
         MsgBox("Erfolgreich gespeichert!")
         Try
             ' This writes the edited line into handling1.dat and then copies it over the local
@@ -161,7 +161,7 @@ Partial Public Class Main
             MessageBox.Show("Fehler beim speichern: " & Err.Description, "Fehler")
         End Try
     End Sub
-    Private Sub ButtonItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem7.Click
         MsgBox("Erfolgreich geladen!")
         ' Loading replaces the local handling.dat with handling1.dat. The game folder copy is left
         ' unchanged.

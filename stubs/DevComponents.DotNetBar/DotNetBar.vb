@@ -211,12 +211,13 @@ Namespace DevComponents.DotNetBar
     Public Class Office2007StartButton
         Inherits ButtonItem
 
-        Private ReadOnly _Menu As New ContextMenuStrip
-        Private ReadOnly _MenuItems As New FlowLayoutPanel With {.AutoSize = True, .FlowDirection = FlowDirection.TopDown}
+        Private ReadOnly _Menu As New ContextMenuStrip With {.ShowImageMargin = False}
+        Private ReadOnly _MenuItems As New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .FlowDirection = FlowDirection.TopDown}
+        Private ReadOnly _MenuHost As New ToolStripControlHost(_MenuItems) With {.AutoSize = False}
         Private ReadOnly _SubItems As New SubItemsCollection(_MenuItems)
 
         Public Sub New()
-            _Menu.Items.Add(New ToolStripControlHost(_MenuItems))
+            _Menu.Items.Add(_MenuHost)
             View.ContextMenuStrip = _Menu
         End Sub
 
@@ -227,6 +228,7 @@ Namespace DevComponents.DotNetBar
         End Property
 
         Protected Overrides Sub OnClick(ByVal e As EventArgs)
+            _MenuHost.Size = _MenuItems.GetPreferredSize(Size.Empty)
             _Menu.Show(View, New Point(0, View.Height))
             MyBase.OnClick(e)
         End Sub
@@ -247,7 +249,7 @@ Namespace DevComponents.DotNetBar
         Private ReadOnly _SubItems As SubItemsCollection
 
         Public Sub New()
-            MyBase.New(New FlowLayoutPanel With {.AutoSize = True, .WrapContents = False})
+            MyBase.New(New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False})
             _SubItems = New SubItemsCollection(View)
         End Sub
 
