@@ -198,6 +198,14 @@ Partial Public Class Main
         masse.Show()
     End Sub
 
+    Private Sub ButtonItem12_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem12.Click
+        optionen.Show()
+    End Sub
+
+    Private Sub ButtonItem16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem16.Click
+        Check4UpdateAsync()
+    End Sub
+
     Private Sub ButtonItem13_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem13.Click
         Me.Close()
     End Sub
@@ -234,8 +242,9 @@ Partial Public Class Main
     ''' <param name="sender">Instance of _UPD</param>
     Private Sub UpdateAvailable(ByVal sender As Object)
 
-
-        RunUpdate()
+        ' The dialog is shown on the form's own thread: under Mono, a window painted from the
+        ' worker thread breaks the painting of both.
+        Me.Invoke(New MethodInvoker(AddressOf RunUpdate))
     End Sub
 
     Private Sub RunUpdate()

@@ -139,7 +139,7 @@ Public Class Updater
     Private Function InternetAvailable() As Boolean
         If My.Computer.Network.IsAvailable Then
             Try
-                Return My.Computer.Network.Ping("www.google.de", 500)
+                Return My.Computer.Network.Ping(My.Settings.PingHost, 500)
             Catch
                 Return False
             End Try
