@@ -39,33 +39,13 @@ Namespace ComponentFactory.Krypton.Toolkit
     Public Class KryptonButton
         Inherits Button
 
-        Private ReadOnly _Values As ButtonValues
-
-        Public Sub New()
-            _Values = New ButtonValues(Me)
-        End Sub
-
-        Public ReadOnly Property Values As ButtonValues
-            Get
-                Return _Values
-            End Get
-        End Property
+        Public ReadOnly Property Values As New ButtonValues(Me)
     End Class
 
     Public Class KryptonRadioButton
         Inherits RadioButton
 
-        Private ReadOnly _Values As ButtonValues
-
-        Public Sub New()
-            _Values = New ButtonValues(Me)
-        End Sub
-
-        Public ReadOnly Property Values As ButtonValues
-            Get
-                Return _Values
-            End Get
-        End Property
+        Public ReadOnly Property Values As New ButtonValues(Me)
     End Class
 
     ''' <summary>The content of a button: Text and Image are what the control shows.</summary>

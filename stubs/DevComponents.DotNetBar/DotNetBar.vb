@@ -214,18 +214,12 @@ Namespace DevComponents.DotNetBar
         Private ReadOnly _Menu As New ContextMenuStrip With {.ShowImageMargin = False}
         Private ReadOnly _MenuItems As New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .FlowDirection = FlowDirection.TopDown}
         Private ReadOnly _MenuHost As New ToolStripControlHost(_MenuItems) With {.AutoSize = False}
-        Private ReadOnly _SubItems As New SubItemsCollection(_MenuItems)
+        Public ReadOnly Property SubItems As New SubItemsCollection(_MenuItems)
 
         Public Sub New()
             _Menu.Items.Add(_MenuHost)
             View.ContextMenuStrip = _Menu
         End Sub
-
-        Public ReadOnly Property SubItems As SubItemsCollection
-            Get
-                Return _SubItems
-            End Get
-        End Property
 
         Protected Overrides Sub OnClick(ByVal e As EventArgs)
             _MenuHost.Size = _MenuItems.GetPreferredSize(Size.Empty)
@@ -246,18 +240,12 @@ Namespace DevComponents.DotNetBar
     Public Class ItemContainer
         Inherits BaseItem
 
-        Private ReadOnly _SubItems As SubItemsCollection
-
         Public Sub New()
             MyBase.New(New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False})
-            _SubItems = New SubItemsCollection(View)
+            SubItems = New SubItemsCollection(View)
         End Sub
 
         Public ReadOnly Property SubItems As SubItemsCollection
-            Get
-                Return _SubItems
-            End Get
-        End Property
 
         Public Property LayoutOrientation As eOrientation
             Get
@@ -403,19 +391,13 @@ Namespace DevComponents.DotNetBar
 
         Private ReadOnly _ItemsPanel As New FlowLayoutPanel With {.Dock = DockStyle.Fill}
         Private ReadOnly _Title As New Label With {.Dock = DockStyle.Bottom, .Height = 18, .TextAlign = ContentAlignment.MiddleCenter}
-        Private ReadOnly _Items As New SubItemsCollection(_ItemsPanel)
+        Public ReadOnly Property Items As New SubItemsCollection(_ItemsPanel)
 
         Public Sub New()
             BorderStyle = BorderStyle.FixedSingle
             Controls.Add(_ItemsPanel)
             Controls.Add(_Title)
         End Sub
-
-        Public ReadOnly Property Items As SubItemsCollection
-            Get
-                Return _Items
-            End Get
-        End Property
 
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e)
@@ -438,25 +420,13 @@ Namespace DevComponents.DotNetBar
 
         Private ReadOnly _QuickToolbar As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 30}
         Private ReadOnly _TabHeaders As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 30}
-        Private ReadOnly _Items As New SubItemsCollection(_TabHeaders)
-        Private ReadOnly _QuickToolbarItems As New SubItemsCollection(_QuickToolbar)
+        Public ReadOnly Property Items As New SubItemsCollection(_TabHeaders)
+        Public ReadOnly Property QuickToolbarItems As New SubItemsCollection(_QuickToolbar)
 
         Public Sub New()
             Controls.Add(_TabHeaders)
             Controls.Add(_QuickToolbar)
         End Sub
-
-        Public ReadOnly Property Items As SubItemsCollection
-            Get
-                Return _Items
-            End Get
-        End Property
-
-        Public ReadOnly Property QuickToolbarItems As SubItemsCollection
-            Get
-                Return _QuickToolbarItems
-            End Get
-        End Property
 
         Protected Overrides Sub OnControlAdded(ByVal e As ControlEventArgs)
             MyBase.OnControlAdded(e)
