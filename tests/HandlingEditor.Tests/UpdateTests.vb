@@ -130,4 +130,16 @@ Public Class UpdateTests
                    Assert.False(Global.Handling_Editor.My.Settings.Check4UpdateOnLoad)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SavedSettingsAndDefaultsHoldAfterReload()
+        Dim settings As Global.Handling_Editor.My.MySettings = Global.Handling_Editor.My.Settings
+        IO.File.Delete(Global.System.Configuration.ConfigurationManager.OpenExeConfiguration(Global.System.Configuration.ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath)
+        settings.Reload()
+        settings.Verz = "/tmp/kept"
+        settings.Save()
+        settings.Reload()
+        Assert.Equal("/tmp/kept", settings.Verz)
+        Assert.Equal("http://updates.example/handling/current.txt", settings.UpdateURL)
+    End Sub
 End Class
