@@ -24,16 +24,15 @@ Partial Public Class Main
 
 
 
-        ' The whole file is read again on every click. The path is built from the current working
-        ' directory, not the program's folder, so it depends on where the process was started
-        ' from.
-        Dim lines() As String = System.IO.File.ReadAllLines(CurDir() & "\data\handling.dat")
-
         Dim fields
 
         ' Any exception ends the copying at the field that caused it. Fields assigned before that
         ' point show the new car, and the rest keep the previous car's values.
         Try
+            ' The whole file is read again on every click. The path is built from the current working
+            ' directory, not the program's folder, so it depends on where the process was started
+            ' from.
+            Dim lines() As String = System.IO.File.ReadAllLines(CurDir() & "\data\handling.dat")
 
             Dim tx As String = lines(ListBox1.SelectedIndex)
 
@@ -83,6 +82,7 @@ Partial Public Class Main
             TextBox4.Text = fields(35)
             TextBox5.Text = fields(36)
         Catch
+            MessageBox.Show("Fehler beim laden: " & Err.Description, "Fehler")
         End Try
 
         ' The image is chosen only by comparing the selected item with these literal names. A car

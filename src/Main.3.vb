@@ -13,11 +13,11 @@ Partial Public Class Main
         ' the Try.
         ListBox1.SelectedItem = SonstigesCombo.SelectedItem
         Me.Show()
-        ' Die Textdatei in einem Array einlesen
-        Dim filename() As String = IO.File.ReadAllLines(CurDir() & "\data\handling.dat")
-        ' Any failure below is swallowed. Fields already set keep their new values, and the rest
+        ' Any failure below is reported. Fields already set keep their new values, and the rest
         ' keep the previous vehicle's values.
         Try
+            ' Die Textdatei in einem Array einlesen
+            Dim filename() As String = IO.File.ReadAllLines(CurDir() & "\data\handling.dat")
             Dim vehiclecode As String = filename(ListBox1.SelectedIndex)
             ' Die Zeile anhand des vereinbarten Trennzeichens trennen
             Dim NameParts As Object = Split(vehiclecode, "   ")
@@ -58,6 +58,7 @@ Partial Public Class Main
             TextBox1.Text = NameParts(32)
             TextBox2.Text = NameParts(33)
         Catch
+            MessageBox.Show("Fehler beim laden: " & Err.Description, "Fehler")
         End Try
         ' A name with no match here leaves the previous picture in place.
         If SonstigesCombo.SelectedItem = "SUBWAY" Then
@@ -75,9 +76,9 @@ Partial Public Class Main
         ' number.
         ListBox1.SelectedItem = RadCombo.SelectedItem
         Me.Show()
-        ' Die Textdatei in einem Array einlesen
-        Dim filename() As String = IO.File.ReadAllLines(CurDir() & "\data\handling.dat")
         Try
+            ' Die Textdatei in einem Array einlesen
+            Dim filename() As String = IO.File.ReadAllLines(CurDir() & "\data\handling.dat")
             Dim vehiclecode As String = filename(ListBox1.SelectedIndex)
             ' Die Zeile anhand des vereinbarten Trennzeichens trennen
             Dim NameParts As Object = Split(vehiclecode, "   ")
@@ -121,6 +122,7 @@ Partial Public Class Main
             TextBox4.Text = NameParts(35)
             TextBox5.Text = NameParts(36)
         Catch
+            MessageBox.Show("Fehler beim laden: " & Err.Description, "Fehler")
         End Try
         ' A name with no match here leaves the previous picture in place.
         If RadCombo.SelectedItem = "FAGGIO" Then

@@ -10,11 +10,11 @@ Partial Public Class Main
         ' whose text equals the chosen combo item.
         ListBox1.SelectedItem = BooteCombo.SelectedItem
         Me.Show()
-        ' The path is built from the process's current directory, not the executable's folder. The
-        ' file is read again on every click.
-        Dim sites As String() = IO.File.ReadAllLines(CurDir() + "\data\handling.dat")
 
         Try
+            ' The path is built from the process's current directory, not the executable's folder. The
+            ' file is read again on every click.
+            Dim sites As String() = IO.File.ReadAllLines(CurDir() + "\data\handling.dat")
             ' Declared as Object, so array(n) is resolved by late binding and needs Option Strict
             ' Off.
             Dim array As Object
@@ -66,6 +66,7 @@ Partial Public Class Main
             TextBox4.Text = array(35)
             TextBox5.Text = array(36)
         Catch
+            MessageBox.Show("Fehler beim laden: " & Err.Description, "Fehler")
         End Try
         ' A name with no branch here leaves the previous picture in the viewer.
         If BooteCombo.SelectedItem = "DINGHY" Then
@@ -96,9 +97,9 @@ Partial Public Class Main
     Private Sub FlugCombo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FlugCombo.Click
         ListBox1.SelectedItem = FlugCombo.SelectedItem
         Me.Show()
-        Dim sites As String() = IO.File.ReadAllLines(CurDir() + "\data\handling.dat")
 
         Try
+            Dim sites As String() = IO.File.ReadAllLines(CurDir() + "\data\handling.dat")
             Dim array As Object
             Dim zeile = sites(ListBox1.SelectedIndex)
             array = Split(zeile, "   ")
@@ -139,6 +140,7 @@ Partial Public Class Main
             TextBox4.Text = array(35)
             TextBox5.Text = array(36)
         Catch
+            MessageBox.Show("Fehler beim laden: " & Err.Description, "Fehler")
         End Try
         ' Every aircraft branch assigns the same resource, nicht. A name not listed keeps the
         ' previous picture.

@@ -21,7 +21,7 @@ Partial Public Class Main
             Dim fci As New FileInfo(My.Settings.Verz + "\pc\data\filelist.pak")
             ' The filelist.pak swap only happens when the file is exactly 13648076 bytes long. Any
             ' other size leaves the file in place and just shows a message. The restore handler
-            ' uses the same byte count to tell whether a swap was made.
+            ' uses the same byte count and filelist.pak.bak to tell whether a swap was made.
             If fci.Length = ("13648076") Then
                 My.Computer.FileSystem.RenameFile(My.Settings.Verz + "\pc\data\filelist.pak", "filelist.pak.bak")
                 File.Copy(CurDir() + "\data\filelist.pak", My.Settings.Verz + "\pc\data\filelist.pak")
@@ -31,10 +31,12 @@ Partial Public Class Main
         Catch
             MessageBox.Show("Das Backup konnte nicht erstellt werden. Fehler: " & Err.Description, "Fehler")
             Me.Close()
+            Exit Sub
         End Try
         MsgBox("Backup erfolgreich durchgeführt!")
     End Sub
     Private Sub ButtonItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem24.Click
+        Dim zurueckgesetzt As Boolean
         Try
             statuslbl.Text = ("nicht modifizierbar!")
             statuslbl.ForeColor = Color.Red
@@ -46,24 +48,28 @@ Partial Public Class Main
                 File.Delete(My.Settings.Verz + "\common\data\handling.dat")
                 My.Computer.FileSystem.RenameFile(My.Settings.Verz + "\common\data\handling.dat.bak", "handling.dat")
                 File.Delete(My.Settings.Verz + "\common\data\handling.dat.bak")
+                zurueckgesetzt = True
             Else
                 MsgBox("Originale handling.dat ist vorhanden! Wiederherstellung nicht möglich!")
             End If
             Dim fci2 As New FileInfo(My.Settings.Verz + "\pc\data\filelist.pak")
             ' If the size still equals the fixed byte count, the file was never swapped, so there
-            ' is nothing to restore from filelist.pak.bak.
+            ' is nothing to restore from filelist.pak.bak. A file of another size is only swapped
+            ' back when filelist.pak.bak exists; without it the backup left the file in place.
             If fci2.Length = ("13648076") Then
                 MsgBox("Error: Ihre Filelist.pak entspricht der Originalen Größe!")
-            Else
+            ElseIf My.Computer.FileSystem.FileExists(My.Settings.Verz + "\pc\data\filelist.pak.bak") Then
                 File.Delete(My.Settings.Verz + "\pc\data\filelist.pak")
                 My.Computer.FileSystem.RenameFile(My.Settings.Verz + "\pc\data\filelist.pak.bak", "filelist.pak")
                 File.Delete(My.Settings.Verz + "\pc\data\filelist.pak.bak")
+                zurueckgesetzt = True
             End If
         Catch
             MessageBox.Show("Es konnte nicht wiederhergestellt werden. Fehler: " & Err.Description, "Fehler")
             Me.Close()
+            Exit Sub
         End Try
-        MsgBox("Backup erfolgreich zurückgesetzt!")
+        If zurueckgesetzt Then MsgBox("Backup erfolgreich zurückgesetzt!")
     End Sub
     Private Sub ButtonItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem1.Click
         ' The status label texts act as the switch for whether editing is allowed. They must match
@@ -125,13 +131,18 @@ Partial Public Class Main
         End Try
     End Function
     Private Sub ButtonItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem37.Click
-        MsgBox("Erfolgreich wiederhergestellt!")
         ' The local working copy is first reset from the local .bak. The game folder is then
         ' updated from that reset copy, so both end up identical.
-        File.Delete(CurDir() + "\data\handling.dat")
-        File.Copy(CurDir() + "\data\handling.dat.bak", CurDir() + "\data\handling.dat")
-        File.Delete(My.Settings.Verz + "\common\data\handling.dat")
-        File.Copy(CurDir() + "\data\handling.dat", My.Settings.Verz + "\common\data\handling.dat")
+        Try
+            File.Delete(CurDir() + "\data\handling.dat")
+            File.Copy(CurDir() + "\data\handling.dat.bak", CurDir() + "\data\handling.dat")
+            File.Delete(My.Settings.Verz + "\common\data\handling.dat")
+            File.Copy(CurDir() + "\data\handling.dat", My.Settings.Verz + "\common\data\handling.dat")
+        Catch
+            MessageBox.Show("Es konnte nicht wiederhergestellt werden. Fehler: " & Err.Description, "Fehler")
+            Exit Sub
+        End Try
+        MsgBox("Erfolgreich wiederhergestellt!")
     End Sub
     Private Sub ButtonItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem6.Click
         MsgBox("Erfolgreich gespeichert!")

@@ -197,6 +197,9 @@ Public Class UpdateDialog
                 IO.File.Delete(_SFD.FileName)
                 IO.File.Move(_tempfile, _SFD.FileName)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                DownloadComplete(sender, False)
+                Exit Sub
             End Try
 
             Label1.Text = "Um das Update zu installieren muss " & _ProgramName & " beendet werden." & _

@@ -171,8 +171,10 @@ Public Class Updater
             _WebClient = New WebClient
             Dim uri As New Uri(_BuildURL)
             _WebClient.DownloadFileAsync(uri, ziel)
+            Return True
         Catch ex As UriFormatException
             MessageBox.Show(ex.Message)
+            RaiseEvent DownloadFileCompleted(Me, False)
         End Try
     End Function
 

@@ -65,6 +65,8 @@ Public Class GameFolderTests
                    Assert.Equal("Error: Ihre Filelist.pak entspricht nicht der Originalen Größe!", said(0))
                    Assert.Equal("other", File.ReadAllText(GameFile("filelist.pak")))
                    Assert.False(File.Exists(GameFile("filelist.pak.bak")))
+                   Ui.Click(_Form, "ButtonItem24")
+                   Assert.Equal("other", File.ReadAllText(GameFile("filelist.pak")))
                End Sub)
     End Sub
 
@@ -91,9 +93,20 @@ Public Class GameFolderTests
                    Open()
                    Dim said = Ui.Click(_Form, "ButtonItem24")
                    Assert.Equal({"Originale handling.dat ist vorhanden! Wiederherstellung nicht möglich!",
-                                 "Error: Ihre Filelist.pak entspricht der Originalen Größe!",
-                                 "Backup erfolgreich zurückgesetzt!"}, said)
+                                 "Error: Ihre Filelist.pak entspricht der Originalen Größe!"}, said)
                    Assert.Equal(OriginalPakSize, New FileInfo(GameFile("filelist.pak")).Length)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResetAndBackupWithoutTheGameFolderReportOnlyTheError()
+        Ui.Run(Sub()
+                   Open()
+                   Global.Handling_Editor.My.Settings.Verz = Path.Combine(_Game, "missing")
+                   Dim said = Ui.Click(_Form, "ButtonItem37")
+                   Assert.StartsWith("Es konnte nicht wiederhergestellt werden. Fehler: ", Assert.Single(said))
+                   said = Ui.Click(_Form, "ButtonItem23")
+                   Assert.StartsWith("Das Backup konnte nicht erstellt werden. Fehler: ", Assert.Single(said))
                End Sub)
     End Sub
 

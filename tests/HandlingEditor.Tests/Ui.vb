@@ -51,11 +51,10 @@ Module Ui
         Return folder
     End Function
 
-    ''' <summary>Picks the vehicle in the named list of the ribbon, as a user does.</summary>
-    Sub Pick(ByVal form As Form, ByVal list As String, ByVal vehicle As String)
-        Find(form, list).Controls.OfType(Of ComboBox)().Single().SelectedItem = vehicle
-        Application.DoEvents()
-    End Sub
+    ''' <summary>Picks the vehicle in the named list of the ribbon, as a user does; returns what message boxes said.</summary>
+    Function Pick(ByVal form As Form, ByVal list As String, ByVal vehicle As String) As List(Of String)
+        Return AnsweringDialogs(Sub() Find(form, list).Controls.OfType(Of ComboBox)().Single().SelectedItem = vehicle)
+    End Function
 
     Sub Show(ByVal form As Form)
         form.Show()

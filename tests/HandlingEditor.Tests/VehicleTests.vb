@@ -64,6 +64,16 @@ Public Class VehicleTests
     End Sub
 
     <Fact>
+    Public Sub AMissingDataFileIsReported()
+        Ui.Run(Sub()
+                   Dim form As Main = OpenMain()
+                   IO.File.Delete(IO.Path.Combine(Ui.UseDataFolder(form), "data", "handling.dat"))
+                   Dim said = Ui.Pick(form, "AutoCombo", "COMET")
+                   Assert.StartsWith("Fehler beim laden: ", Assert.Single(said))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SonstigesLeavesTextBox3To5AsTheyWere()
         Ui.Run(Sub()
                    Dim form As Main = OpenMain()
@@ -88,8 +98,7 @@ Public Class VehicleTests
                    Dim viewer As viewer = Global.Handling_Editor.My.MyProject.Forms.viewer
                    Assert.True(viewer.Visible)
                    Assert.Equal(New Size(400, 240), viewer.PictureBox1.Image.Size)
-                   Assert.Equal(viewer.PictureBox1.Width + 10, viewer.Width)
-                   Assert.Equal(viewer.PictureBox1.Height + 10, viewer.Height)
+                   Assert.Equal(New Size(viewer.PictureBox1.Width + 10, viewer.PictureBox1.Height + 10), viewer.ClientSize)
                End Sub)
     End Sub
 
