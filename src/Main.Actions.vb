@@ -11,8 +11,7 @@ Partial Public Class Main
             Dim zielpfad As String = My.Settings.Verz + "\common\data\handling.dat.bak"
             ' A backup is only made when no handling.dat.bak exists yet. Clicking again therefore
             ' never overwrites the first backup with an already edited file.
-            If My.Computer.FileSystem.FileExists(zielpfad) Then
-            Else
+            If Not My.Computer.FileSystem.FileExists(zielpfad) Then
                 ' The original is renamed out of the way first because File.Copy without the
                 ' overwrite flag throws when the target already exists.
                 My.Computer.FileSystem.RenameFile(My.Settings.Verz + "\common\data\handling.dat", "handling.dat.bak")
@@ -22,7 +21,7 @@ Partial Public Class Main
             ' The filelist.pak swap only happens when the file is exactly 13648076 bytes long. Any
             ' other size leaves the file in place and just shows a message. The restore handler
             ' uses the same byte count and filelist.pak.bak to tell whether a swap was made.
-            If fci.Length = ("13648076") Then
+            If fci.Length = 13648076 Then
                 My.Computer.FileSystem.RenameFile(My.Settings.Verz + "\pc\data\filelist.pak", "filelist.pak.bak")
                 File.Copy(CurDir() + "\data\filelist.pak", My.Settings.Verz + "\pc\data\filelist.pak")
             Else
@@ -56,7 +55,7 @@ Partial Public Class Main
             ' If the size still equals the fixed byte count, the file was never swapped, so there
             ' is nothing to restore from filelist.pak.bak. A file of another size is only swapped
             ' back when filelist.pak.bak exists; without it the backup left the file in place.
-            If fci2.Length = ("13648076") Then
+            If fci2.Length = 13648076 Then
                 MsgBox("Error: Ihre Filelist.pak entspricht der Originalen Größe!")
             ElseIf My.Computer.FileSystem.FileExists(My.Settings.Verz + "\pc\data\filelist.pak.bak") Then
                 File.Delete(My.Settings.Verz + "\pc\data\filelist.pak")
@@ -79,8 +78,7 @@ Partial Public Class Main
         Else
             MsgBox("Erfolgreich eingefügt!")
             Dim zieldatei As String = My.Settings.Verz + "\common\data\handling.dat"
-            If (Me.RemoveWriteProtection(zieldatei)) Then
-            End If
+            Me.RemoveWriteProtection(zieldatei)
             Try
                 Dim strs() As String = System.IO.File.ReadAllLines(CurDir() + "\data\handling.dat")
                 Try
@@ -144,7 +142,7 @@ Partial Public Class Main
         End Try
         MsgBox("Erfolgreich wiederhergestellt!")
     End Sub
-    Private Sub ButtonItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem6.Click
+    Private Sub ButtonItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem6.Click
         MsgBox("Erfolgreich gespeichert!")
         Try
             ' This writes the edited line into handling1.dat and then copies it over the local
@@ -172,7 +170,7 @@ Partial Public Class Main
             MessageBox.Show("Fehler beim speichern: " & Err.Description, "Fehler")
         End Try
     End Sub
-    Private Sub ButtonItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem7.Click
+    Private Sub ButtonItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem7.Click
         MsgBox("Erfolgreich geladen!")
         ' Loading replaces the local handling.dat with handling1.dat. The game folder copy is left
         ' unchanged.
