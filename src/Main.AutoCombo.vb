@@ -34,12 +34,12 @@ Partial Public Class Main
             ' from.
             Dim lines() As String = System.IO.File.ReadAllLines(CurDir() & "\data\handling.dat")
 
-            Dim tx As String = lines(ListBox1.SelectedIndex)
+            Dim line As String = lines(ListBox1.SelectedIndex)
 
             ' The separator is exactly three spaces. A line using tabs or a different number of
             ' spaces splits into a different count of fields, and every later index shifts.
             ' fields(0) is not copied into any box.
-            fields = Split(tx, "   ")
+            fields = Split(line, "   ")
 
             ' Indexes 1 to 36 must stay in file column order, so a line needs at least 37 fields
             ' to fill every box. With 20 fields, for example, boxes up to trbias fill and
