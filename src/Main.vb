@@ -12,7 +12,7 @@ Partial Public Class Main
 
     ''' <summary>
     ''' This field is not declared WithEvents, so Handles clauses cannot bind to it. It is not set
-    ''' in the constructor shown here, so it holds Nothing until something assigns it.
+    ''' in the constructor, so it holds Nothing until Initialise assigns it.
     ''' </summary>
     Private _UPD As Updater
 

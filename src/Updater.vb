@@ -5,25 +5,25 @@ Imports System.Net
 Public Class Updater
 
     ' CurrentVersion
-    Dim _CurrentVersion As version
+    Dim _CurrentVersion As Version
 
-    Public Property CurrentVersion As version
+    Public Property CurrentVersion As Version
         Get
             Return _CurrentVersion
         End Get
-        Set(value As version)
+        Set(value As Version)
             Me._CurrentVersion = value
         End Set
     End Property
 
     ' InstalledVersion
-    Dim _InstalledVersion As version = My.Application.Info.Version
+    Dim _InstalledVersion As Version = My.Application.Info.Version
 
-    Public Property InstalledVersion As version
+    Public Property InstalledVersion As Version
         Get
             Return _InstalledVersion
         End Get
-        Set(value As version)
+        Set(value As Version)
             Me._InstalledVersion = value
         End Set
     End Property
@@ -162,7 +162,7 @@ Public Class Updater
 
     Private Sub ParseVersionFileContent()
         Dim a() As String = _VersionFileContent.Split(";"c)
-        Me._CurrentVersion = New version(a(0))
+        Me._CurrentVersion = New Version(a(0))
         Me._BuildURL = a(1)
     End Sub
 
@@ -175,6 +175,7 @@ Public Class Updater
         Catch ex As UriFormatException
             MessageBox.Show(ex.Message)
             RaiseEvent DownloadFileCompleted(Me, False)
+            Return False
         End Try
     End Function
 

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Handling_Editor
 
-''' <summary>The jobs on the game folder (My.Settings.Verz), made by the stand-in script.</summary>
+''' <summary>The actions on the game folder (My.Settings.Verz), made by the stand-in script.</summary>
 Public Class GameFolderTests
 
     Private Const OriginalPakSize As Long = 13648076
